@@ -130,19 +130,17 @@ Public Class FormTests
         End Using
     End Sub
 
-    <Fact>
-    Sub LoadMapsDecimalVolumesAndUnlistedFpsLimits()
+    ' FPS_LIMIT 0 takes the last rate and 100 the highest listed below it; a decimal MUSIC_VOLUME is
+    ' mapped onto the scrollbar, and capped at 5.
+    <Theory>
+    <InlineData("0", "0.5", "144", 3)>
+    <InlineData("100", "0.95", "75", 5)>
+    Sub LoadMapsDecimalVolumesAndUnlistedFpsLimits(fpsLimit As String, musicVolume As String, fps As String, music As Integer)
         File.WriteAllLines("metin2.cfg", {"WIDTH" & vbTab & "1024", "HEIGHT" & vbTab & "768", "BPP" & vbTab & "32",
-                                          "FPS_LIMIT" & vbTab & "0", "MUSIC_VOLUME" & vbTab & "0.5"})
+                                          "FPS_LIMIT" & vbTab & fpsLimit, "MUSIC_VOLUME" & vbTab & musicVolume})
         Using form = Open()
-            Assert.Equal("144", form.fpslimit.SelectedItem)
-            Assert.Equal(3, form.music.Value)
-        End Using
-        File.WriteAllLines("metin2.cfg", {"WIDTH" & vbTab & "1024", "HEIGHT" & vbTab & "768", "BPP" & vbTab & "32",
-                                          "FPS_LIMIT" & vbTab & "100", "MUSIC_VOLUME" & vbTab & "0.95"})
-        Using form = Open()
-            Assert.Equal("75", form.fpslimit.SelectedItem)
-            Assert.Equal(5, form.music.Value)
+            Assert.Equal(fps, form.fpslimit.SelectedItem)
+            Assert.Equal(music, form.music.Value)
         End Using
     End Sub
 
