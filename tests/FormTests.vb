@@ -58,8 +58,8 @@ Public Class FormTests
     End Function
 
     ''' <summary>
-    ''' Runs the body on a thread of its own, as the program has: Application.Exit, which "Uygula" and
-    ''' "İptal Et" call, ends the message loops of its thread for good.
+    ''' Runs the body on a thread of its own, as the program has: under Mono, Application.Exit, which
+    ''' "Uygula" and "İptal Et" call, ends the message loops of its thread for good.
     ''' </summary>
     Private Shared Sub OnOwnThread(body As Action)
         Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
