@@ -28,6 +28,16 @@ Public Class FormTests
     End Sub
 
     ''' <summary>
+    ''' The radio buttons that are checked when the controls hold Saved.
+    ''' </summary>
+    Private Shared Function SavedButtons(form As Form1) As RadioButton()
+        Return {form.vsynca, form.windowed, form.externalime, form.gecemodua, form.RadioButton26, form.RadioButton28,
+                form.karyagisia, form.RadioButton18, form.pickupa, form.RadioButton3, form.RadioButton5, form.RadioButton7,
+                form.RadioButton9, form.RadioButton11, form.RadioButton13, form.RadioButton15, form.RadioButton19,
+                form.RadioButton21, form.RadioButton23, form.renkliHasara}
+    End Function
+
+    ''' <summary>
     ''' Shows Form1 as the program does. The load's own changes are the first of each control, so
     ''' they show no warning.
     ''' </summary>
@@ -122,10 +132,7 @@ Public Class FormTests
             Assert.Equal("75", form.fpslimit.SelectedItem)
             Assert.Equal("4", form.gamma.SelectedItem)
             Assert.Equal({2, 1, 2, 1}, {form.tnl.SelectedIndex, form.shadow.SelectedIndex, form.music.Value, form.sfx.Value})
-            Assert.All({form.vsynca, form.windowed, form.externalime, form.gecemodua, form.RadioButton26, form.RadioButton28,
-                        form.karyagisia, form.RadioButton18, form.pickupa, form.RadioButton3, form.RadioButton5, form.RadioButton7,
-                        form.RadioButton9, form.RadioButton11, form.RadioButton13, form.RadioButton15, form.RadioButton19,
-                        form.RadioButton21, form.RadioButton23, form.renkliHasara}, Sub(button) Assert.True(button.Checked, button.Name))
+            Assert.All(SavedButtons(form), Sub(button) Assert.True(button.Checked, button.Name))
             Assert.True(form.imlecaktif.Checked)
         End Using
     End Sub
@@ -169,11 +176,7 @@ Public Class FormTests
                                              form.music.Value = 2
                                              form.sfx.Value = 1
                                              form.imlecaktif.Checked = True
-                                             For Each button In {form.vsynca, form.windowed, form.externalime, form.gecemodua,
-                                                                 form.RadioButton26, form.RadioButton28, form.karyagisia, form.RadioButton18,
-                                                                 form.pickupa, form.RadioButton3, form.RadioButton5, form.RadioButton7,
-                                                                 form.RadioButton9, form.RadioButton11, form.RadioButton13, form.RadioButton15,
-                                                                 form.RadioButton19, form.RadioButton21, form.RadioButton23, form.renkliHasara}
+                                             For Each button In SavedButtons(form)
                                                  button.PerformClick()
                                              Next
                                              form.Button1.PerformClick()
