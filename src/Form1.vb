@@ -439,11 +439,16 @@ Public Class Form1
 
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        ' The WIDTH, HEIGHT, BPP and GAMMA lines need a selection. Without one the file is left as
+        ' it was, since opening the writer below empties it.
+        If resolution.SelectedItem Is Nothing OrElse gamma.SelectedItem Is Nothing Then
+            MessageBox.Show("Lütfen çözünürlük ve gamma seçin.", "Uyarı")
+            Exit Sub
+        End If
         ' Opens the same relative path the load reads and replaces its contents. The file is
         ' resolved against the current directory.
         Dim yaz As New IO.StreamWriter("metin2.cfg")
-        ' Needs a resolution selected in the parsed format. Gamma needs a selection too, at the
-        ' GAMMA line.
+        ' The resolution is in the parsed format, as every item is.
         yaz.WriteLine("WIDTH" & vbTab & vbTab & vbTab & vbTab & vbTab & resolution.SelectedItem.ToString.Split("x")(0))
         yaz.WriteLine("HEIGHT" & vbTab & vbTab & vbTab & vbTab & vbTab & resolution.SelectedItem.ToString.Split("x")(1).Split(" ")(0))
         ' BPP is written after WIDTH and HEIGHT, the order the loader needs to rebuild its

@@ -187,6 +187,16 @@ Public Class FormTests
                             form.Button1.PerformClick()
                         End Using
                         Assert.Equal(Saved, File.ReadAllLines("metin2.cfg"))
+                        ' 1280x1024 is not listed at 16bpp, so no resolution is selected; a file without GAMMA
+                        ' leaves no gamma selected. Then "Uygula" warns and leaves the file as it was.
+                        For Each kept In {Saved.Select(Function(line) If(line.StartsWith("BPP"), "BPP" & vbTab & "16", line)),
+                                          Saved.Where(Function(line) Not line.StartsWith("GAMMA"))}
+                            File.WriteAllLines("metin2.cfg", kept)
+                            Using form = Open()
+                                Assert.Equal({"Uyarı"}, BoxesShownBy(AddressOf form.Button1.PerformClick))
+                            End Using
+                            Assert.Equal(kept, File.ReadAllLines("metin2.cfg"))
+                        Next
                     End Sub)
     End Sub
 
