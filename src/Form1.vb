@@ -22,9 +22,9 @@ Public Class Form1
         ' These counters make the first change event of windowed, externalime and tnl skip its
         ' warning. Later changes show it. They are reset before the load code starts changing
         ' those controls.
-        v1 = 0
-        v2 = 0
-        v3 = 0
+        windowedChanges = 0
+        externalimeChanges = 0
+        tnlChanges = 0
         Dim objDisplay As New ClassDisplay(Screen.PrimaryScreen.DeviceName)
 
         ' FillFpsLimits and Button1_Click parse each entry as width, "x", height, a space, depth,
@@ -168,9 +168,9 @@ Public Class Form1
                 End If
                 If line.StartsWith("WINDOWED") Then
                     If line.EndsWith("1") Then
-                        Windowed_1(True)
+                        SetWindowed(True)
                     Else
-                        Windowed_1(False)
+                        SetWindowed(False)
                     End If
                 End If
                 If line.StartsWith("USE_DEFAULT_IME") Then
@@ -334,7 +334,7 @@ Public Class Form1
                 End If
             Next
 
-            Windowed_1(False)
+            SetWindowed(False)
 
             gameime.Checked = True
 
@@ -423,7 +423,7 @@ Public Class Form1
     ''' <summary>
     ''' Sets both buttons explicitly, since setting one to False does not check the other.
     ''' </summary>
-    Sub Windowed_1(yes As Boolean)
+    Sub SetWindowed(yes As Boolean)
         If yes Then
             windowed.Checked = True
             fullscreen.Checked = False
@@ -433,9 +433,9 @@ Public Class Form1
         End If
     End Sub
 
-    Dim v1 As Integer
-    Dim v2 As Integer
-    Dim v3 As Integer
+    Dim windowedChanges As Integer
+    Dim externalimeChanges As Integer
+    Dim tnlChanges As Integer
 
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -583,8 +583,8 @@ Public Class Form1
     End Sub
 
     Private Sub Windowed_CheckedChanged(sender As Object, e As EventArgs) Handles windowed.CheckedChanged
-        If (v1 = 0) Then
-            v1 = 1
+        If (windowedChanges = 0) Then
+            windowedChanges = 1
         Else
             If windowed.Checked = True Then
                 MessageBox.Show("Bu ayar oyunu yavaşlatabilir.", "Uyarı")
@@ -593,8 +593,8 @@ Public Class Form1
     End Sub
 
     Private Sub Externalime_CheckedChanged(sender As Object, e As EventArgs) Handles externalime.CheckedChanged
-        If (v2 = 0) Then
-            v2 = 1
+        If (externalimeChanges = 0) Then
+            externalimeChanges = 1
         Else
             If externalime.Checked = True Then
                 MessageBox.Show("Bu ayar oyunu yavaşlatabilir.", "Uyarı")
@@ -603,8 +603,8 @@ Public Class Form1
     End Sub
 
     Private Sub Tnl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tnl.SelectedIndexChanged
-        If (v3 = 0) Then
-            v3 = 1
+        If (tnlChanges = 0) Then
+            tnlChanges = 1
         Else
             ' "CPU" and "GPU" must match the item texts set in the designer.
             If (tnl.SelectedItem.ToString = "CPU") Then
