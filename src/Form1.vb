@@ -63,9 +63,7 @@ Public Class Form1
                 End If
 
                 If line.StartsWith("BPP") Then
-                    Dim splited As String = "32|16"
-                    Dim array() As String = splited.Split("|")
-                    For Each item As String In array
+                    For Each item As String In {"32", "16"}
                         If line.EndsWith(item) Then
                             reso_string += " " & item & "bpp"
                         End If
@@ -84,8 +82,7 @@ Public Class Form1
                 ' Only the last character is read, so the value must be a single digit from 1 to
                 ' 5, the gamma item texts.
                 If line.StartsWith("GAMMA") Then
-                    Dim newRow As String = line
-                    Dim chars As Char() = newRow.ToCharArray
+                    Dim chars As Char() = line.ToCharArray
                     For i As Integer = 0 To gamma.Items.Count - 1
                         If gamma.Items(i).Contains(chars.Last.ToString) Then
                             gamma.SelectedIndex = i
@@ -132,20 +129,18 @@ Public Class Form1
                     End If
                 End If
                 If line.StartsWith("MUSIC_VOLUME") Then
-                    Dim newRow As String = line
                     Dim degiskenadi As String = "MUSIC_VOLUME"
-                    Dim MainCrisis() As String
-                    Dim Num1 As String
-                    line = New String(newRow.ToCharArray())
+                    Dim parts() As String
+                    Dim volumeText As String
                     ' Splitting on the key name leaves the value as the second element.
-                    MainCrisis = Split(line, degiskenadi)
-                    Num1 = MainCrisis(1).Trim
-                    If (Num1.Contains(".")) Then
-                        Dim MusicVolume As Double = Val(Num1)
+                    parts = Split(line, degiskenadi)
+                    volumeText = parts(1).Trim
+                    If (volumeText.Contains(".")) Then
+                        Dim MusicVolume As Double = Val(volumeText)
                         ' Maps a decimal volume onto the 0 to 5 scrollbar. For 0.5, 10^(-0.9) =
                         ' 0.126, minus 0.1, times 100 gives 2.59, stored as 3. Anything above
                         ' about 0.88 comes out over 5 and is capped at 5.
-                        Dim MusicLevel = (((Math.Pow(10, -1 + MusicVolume / 5))) - 0.1F) * 100
+                        Dim MusicLevel = (Math.Pow(10, -1 + MusicVolume / 5) - 0.1F) * 100
                         If (MusicLevel > 5) Then
                             music.Value = 5
                         Else
@@ -155,13 +150,12 @@ Public Class Form1
                         ' A value without a decimal point goes straight onto the scrollbar. Values
                         ' written by this form are whole numbers, so they take this path on the
                         ' next load.
-                        music.Value = Num1.ToString
+                        music.Value = volumeText
                     End If
 
                 End If
                 If line.StartsWith("VOICE_VOLUME") Then
-                    Dim newRow As String = line
-                    Dim chars As Char() = newRow.ToCharArray
+                    Dim chars As Char() = line.ToCharArray
                     ' Last character only. The value must be one digit within the scrollbar's 0 to
                     ' 5 range.
                     sfx.Value = chars.Last.ToString
@@ -181,15 +175,13 @@ Public Class Form1
                     End If
                 End If
                 If line.StartsWith("SOFTWARE_TILING") Then
-                    Dim newRow As String = line
-                    Dim chars As Char() = newRow.ToCharArray
+                    Dim chars As Char() = line.ToCharArray
                     ' The last character is used as the index. It must be 0 to 2 for tnl and 0 to
                     ' 3 for shadow, the sizes of their item lists.
                     tnl.SelectedIndex = chars.Last.ToString
                 End If
                 If line.StartsWith("SHADOW_LEVEL") Then
-                    Dim newRow As String = line
-                    Dim chars As Char() = newRow.ToCharArray
+                    Dim chars As Char() = line.ToCharArray
                     shadow.SelectedIndex = chars.Last.ToString
                 End If
                 If line.StartsWith("NIGHT") Then
