@@ -330,10 +330,10 @@ Public Class Form1
 
             gameime.Checked = True
 
-            music.Value = "5"
-            sfx.Value = "5"
-            tnl.SelectedIndex = "0"
-            shadow.SelectedIndex = "3"
+            music.Value = 5
+            sfx.Value = 5
+            tnl.SelectedIndex = 0
+            shadow.SelectedIndex = 3
 
             gecemoduk.Checked = True
             karyagisik.Checked = True
